@@ -585,10 +585,13 @@ Public Class RRS_MAT
         Dim filestream As New System.IO.FileStream(pathToCreateFile & name & ".rmtl", System.IO.FileMode.Create)
         ' The whole array is written from offset 0 in one call. An empty resource array produces
         ' an empty but existing file and still returns True.
-        filestream.Write(bytoRetStore, 0, bytoRetStore.Length)
-        ' Closing flushes the buffered bytes and releases the handle. The file is only complete,
-        ' and only openable by other code, after this call.
-        filestream.Close()
+        Try
+            filestream.Write(bytoRetStore, 0, bytoRetStore.Length)
+        Finally
+            ' Closing flushes the buffered bytes and releases the handle. The file is only complete,
+            ' and only openable by other code, after this call.
+            filestream.Close()
+        End Try
         ' Drops the local references to the resource bytes and the stream so that the forced
         ' collection below can reclaim them.
         bytoRetStore = Nothing

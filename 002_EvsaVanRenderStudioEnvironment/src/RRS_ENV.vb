@@ -72,8 +72,11 @@ Public Class RRS_ENV
             ' joined by plain concatenation, so pathToCreateFile must end with a separator.
             ' FileMode.Create overwrites an existing file.
             outStream = New FileStream(pathToCreateFile & name & ".renv", FileMode.Create)
-            outStream.Write(enviroBinary, 0, enviroBinary.Length)
-            outStream.Close()
+            Try
+                outStream.Write(enviroBinary, 0, enviroBinary.Length)
+            Finally
+                outStream.Close()
+            End Try
             String1 = Nothing
             enviroBinary = Nothing
             outStream = Nothing

@@ -1175,10 +1175,13 @@ Public Class RRS_GP
         ' file names.
         bwShader = New FileStream(pathToCreateFile & name & ".rmtl", FileMode.Create)
         ' The whole array is written in one call, from offset 0 for its full length.
-        bwShader.Write(shaderfileByte, 0, shaderfileByte.Length)
-        ' The stream is closed before returning, so the file is complete and its handle released
-        ' by the time the caller sees True.
-        bwShader.Close()
+        Try
+            bwShader.Write(shaderfileByte, 0, shaderfileByte.Length)
+        Finally
+            ' The stream is closed before returning, so the file is complete and its handle released
+            ' by the time the caller sees True.
+            bwShader.Close()
+        End Try
 
         ' The file is already closed at this point. Dropping these references and forcing a
         ' collection has no effect on what was written.
