@@ -14,17 +14,17 @@ Public Class RRS_MAT
         ' Only family is checked for Nothing. This turns a missing family into a False result
         ' instead of an exception when Replace is called below.
         If family Is Nothing Then Return False
-        Dim bytoRetStore As Byte()
-        Dim xname As String
+        Dim materialBytes As Byte()
+        Dim keyName As String
         ' Name must not be Nothing, because it is used here without a check. Each space, comma,
         ' hyphen and parenthesis becomes its own underscore and runs are not collapsed, so
         ' "Almandite (Red-Violet)" becomes "Almandite__Red_Violet_" and "Glass - Blue" becomes
         ' "Glass___Blue". All other characters pass through unchanged.
-        xname = name.Replace(" ", "_")
-        xname = xname.Replace(",", "_")
-        xname = xname.Replace("-", "_")
-        xname = xname.Replace("(", "_")
-        xname = xname.Replace(")", "_")
+        keyName = name.Replace(" ", "_")
+        keyName = keyName.Replace(",", "_")
+        keyName = keyName.Replace("-", "_")
+        keyName = keyName.Replace("(", "_")
+        keyName = keyName.Replace(")", "_")
 
         ' Holds the resource property value as Object until it is cast to bytes after the Select
         ' Case.
@@ -34,7 +34,7 @@ Public Class RRS_MAT
         ' family "Metal" with name "Gold 14k Pink Polish" gives
         ' "Material_Metal_Gold_14k_Pink_Polish", and family " Gems " gives the prefix
         ' "Material_Gems_".
-        templateName = "Material_" & family.Replace(" ", "") & "_" & xname
+        templateName = "Material_" & family.Replace(" ", "") & "_" & keyName
         ' Starts as Nothing, and every Case that matches assigns it. If the resource property
         ' itself returns Nothing, the check after the cast catches it.
         temp = Nothing
@@ -568,13 +568,12 @@ Public Class RRS_MAT
             Case Else
                 Return False
         End Select
-        bytoRetStore = Nothing
         ' The matched resource is expected to be a byte array. If it is some other type, CType
         ' throws an InvalidCastException instead of returning False.
-        bytoRetStore = CType(temp, Byte())
+        materialBytes = CType(temp, Byte())
         ' A resource that yields Nothing is reported as failure before the file is opened, so no
         ' empty file is left behind.
-        If bytoRetStore Is Nothing Then Return False
+        If materialBytes Is Nothing Then Return False
         ' The file is named after the caller's original name, not the underscored key, so spaces
         ' and parentheses stay in the file name. The folder is joined by plain concatenation, so
         ' pathToCreateFile must end with a directory separator. For example, "mats\" plus "Ruby"
@@ -586,7 +585,7 @@ Public Class RRS_MAT
         ' The whole array is written from offset 0 in one call. An empty resource array produces
         ' an empty but existing file and still returns True.
         Try
-            filestream.Write(bytoRetStore, 0, bytoRetStore.Length)
+            filestream.Write(materialBytes, 0, materialBytes.Length)
         Finally
             ' Closing flushes the buffered bytes and releases the handle. The file is only complete,
             ' and only openable by other code, after this call.
@@ -594,7 +593,7 @@ Public Class RRS_MAT
         End Try
         ' Drops the local references to the resource bytes and the stream so that the forced
         ' collection below can reclaim them.
-        bytoRetStore = Nothing
+        materialBytes = Nothing
         temp = Nothing
         filestream = Nothing
         ' Forces a collection of all generations on every call, which adds a pause each time a
