@@ -23,12 +23,12 @@ Public Class RRS_GP
         ' Else and returns False.
         If family Is Nothing Then Return False
 
-        Dim nameFile As String
+        Dim keyName As String
 
         ' Strings are immutable, so the replacements below build a new value and leave name
         ' unchanged. The file name at the end relies on that, because it uses the original name,
         ' not the key form.
-        nameFile = name
+        keyName = name
         ' Each of the five replacements maps one character to one underscore. The order of these
         ' lines does not matter, because no replacement produces a character that a later one
         ' would change. Runs of replaced characters become runs of underscores. For example,
@@ -36,24 +36,24 @@ Public Class RRS_GP
         ' (2)" (space, open paren, close paren) becomes "Glossy__2_". The number of underscores
         ' between two words in a key is therefore exactly the number of replaced characters
         ' between them in the name.
-        nameFile = nameFile.Replace(" ", "_")
-        nameFile = nameFile.Replace(",", "_")
-        nameFile = nameFile.Replace("-", "_")
-        nameFile = nameFile.Replace("(", "_")
+        keyName = keyName.Replace(" ", "_")
+        keyName = keyName.Replace(",", "_")
+        keyName = keyName.Replace("-", "_")
+        keyName = keyName.Replace("(", "_")
         ' Any other character (period, apostrophe, ampersand, slash, colon and so on) passes
         ' through unchanged. Every key below contains only letters, digits and underscores, so a
         ' name with such a character can never match and the call returns False.
-        nameFile = nameFile.Replace(")", "_")
+        keyName = keyName.Replace(")", "_")
 
 
         ' The family is treated differently from the name: its spaces are removed rather than
         ' turned into underscores, and no other character is touched. For example, family "Solid
         ' Color" with name "Wheat Matte" gives "GroundPlanes_SolidColor_Wheat_Matte". A family
         ' spelled "Solid-Color" would keep its hyphen and match nothing.
-        Dim fullName As String = "GroundPlanes_" & family.Replace(" ", "") & "_" & nameFile
+        Dim fullName As String = "GroundPlanes_" & family.Replace(" ", "") & "_" & keyName
         Dim objectResource As Object = Nothing
         Dim shaderfileByte() As Byte = Nothing
-        Dim bwShader As FileStream
+        Dim outStream As FileStream
 
 
         ' The key must equal a Case text exactly. Under Option Compare Binary, the default, the
@@ -1157,7 +1157,6 @@ Public Class RRS_GP
                 Return False
         End Select
 
-        shaderfileByte = Nothing
         ' This narrows Object to Byte() implicitly. A resource of any other type would throw
         ' InvalidCastException here rather than return False.
         shaderfileByte = objectResource
@@ -1173,21 +1172,21 @@ Public Class RRS_GP
         ' parentheses. FileMode.Create replaces an existing file of the same name without asking.
         ' Two display names that sanitize to the same key write the same bytes under different
         ' file names.
-        bwShader = New FileStream(pathToCreateFile & name & ".rmtl", FileMode.Create)
+        outStream = New FileStream(pathToCreateFile & name & ".rmtl", FileMode.Create)
         ' The whole array is written in one call, from offset 0 for its full length.
         Try
-            bwShader.Write(shaderfileByte, 0, shaderfileByte.Length)
+            outStream.Write(shaderfileByte, 0, shaderfileByte.Length)
         Finally
             ' The stream is closed before returning, so the file is complete and its handle released
             ' by the time the caller sees True.
-            bwShader.Close()
+            outStream.Close()
         End Try
 
         ' The file is already closed at this point. Dropping these references and forcing a
         ' collection has no effect on what was written.
         shaderfileByte = Nothing
         objectResource = Nothing
-        bwShader = Nothing
+        outStream = Nothing
         GC.Collect()
 
         ' True means a matching resource was found, written in full, and the stream closed.
