@@ -1,6 +1,4 @@
 Imports System.IO
-Imports System.Resources
-Imports System.Reflection
 
 Public Class RRS_ENV
     ''' <summary>
@@ -9,62 +7,56 @@ Public Class RRS_ENV
     Public Function CreateEnvFile(ByVal name As String, ByVal pathToCreateFile As String) As Boolean
 
         Dim outStream As FileStream
-        Dim rm As ResourceManager
-        Dim enviroBinary As [Byte]()
-        Dim myString As String = name
+        Dim enviroBinary As Byte()
+        Dim keyName As String = name
         ' Turns the display name into a resource key: spaces, commas, hyphens and parentheses
         ' become underscores, so "Meeting Room" gives "Environment_Meeting_Room". name must not be
         ' Nothing.
-        myString = myString.Replace(" ", "_")
-        myString = myString.Replace(",", "_")
-        myString = myString.Replace("-", "_")
-        myString = myString.Replace("(", "_")
-        myString = myString.Replace(")", "_")
-        Dim String1 As Object
-        Dim ResName As String = "Environment_" & myString
-
-        rm = New ResourceManager("My.Resources.ResourceENV", Assembly.GetExecutingAssembly())
-
-        enviroBinary = Nothing
-        String1 = Nothing
+        keyName = keyName.Replace(" ", "_")
+        keyName = keyName.Replace(",", "_")
+        keyName = keyName.Replace("-", "_")
+        keyName = keyName.Replace("(", "_")
+        keyName = keyName.Replace(")", "_")
+        Dim resource As Object
+        Dim ResName As String = "Environment_" & keyName
 
         Select Case ResName
             Case "Environment_Default"
-                String1 = My.Resources.ResourceENV.Environment_Default
+                resource = My.Resources.ResourceENV.Environment_Default
             Case "Environment_Meeting_Room"
-                String1 = My.Resources.ResourceENV.Environment_Meeting_Room
+                resource = My.Resources.ResourceENV.Environment_Meeting_Room
             Case "Environment_Pool"
-                String1 = My.Resources.ResourceENV.Environment_Pool
+                resource = My.Resources.ResourceENV.Environment_Pool
             Case "Environment_Sankeien_Garden"
-                String1 = My.Resources.ResourceENV.Environment_Sankeien_Garden
+                resource = My.Resources.ResourceENV.Environment_Sankeien_Garden
             Case "Environment_Sankeien_Pagoda"
-                String1 = My.Resources.ResourceENV.Environment_Sankeien_Pagoda
+                resource = My.Resources.ResourceENV.Environment_Sankeien_Pagoda
             Case "Environment_Seoul"
-                String1 = My.Resources.ResourceENV.Environment_Seoul
+                resource = My.Resources.ResourceENV.Environment_Seoul
             Case "Environment_StudioA"
-                String1 = My.Resources.ResourceENV.Environment_StudioA
+                resource = My.Resources.ResourceENV.Environment_StudioA
             Case "Environment_StudioB"
-                String1 = My.Resources.ResourceENV.Environment_StudioB
+                resource = My.Resources.ResourceENV.Environment_StudioB
             Case "Environment_StudioC"
-                String1 = My.Resources.ResourceENV.Environment_StudioC
+                resource = My.Resources.ResourceENV.Environment_StudioC
             Case "Environment_StudioD"
-                String1 = My.Resources.ResourceENV.Environment_StudioD
+                resource = My.Resources.ResourceENV.Environment_StudioD
             Case "Environment_StudioE"
-                String1 = My.Resources.ResourceENV.Environment_StudioE
+                resource = My.Resources.ResourceENV.Environment_StudioE
             Case "Environment_StudioF"
-                String1 = My.Resources.ResourceENV.Environment_StudioF
+                resource = My.Resources.ResourceENV.Environment_StudioF
             Case "Environment_StudioG"
-                String1 = My.Resources.ResourceENV.Environment_StudioG
+                resource = My.Resources.ResourceENV.Environment_StudioG
             Case "Environment_StudioH"
-                String1 = My.Resources.ResourceENV.Environment_StudioH
+                resource = My.Resources.ResourceENV.Environment_StudioH
             Case "Environment_Sunrise"
-                String1 = My.Resources.ResourceENV.Environment_Sunrise
+                resource = My.Resources.ResourceENV.Environment_Sunrise
             ' Unknown names return before any file is touched.
             Case Else
                 Return False
         End Select
 
-        enviroBinary = CType(String1, Byte())
+        enviroBinary = CType(resource, Byte())
 
         ' A missing resource yields Nothing, so nothing is written.
         If Not enviroBinary Is Nothing Then
@@ -77,7 +69,7 @@ Public Class RRS_ENV
             Finally
                 outStream.Close()
             End Try
-            String1 = Nothing
+            resource = Nothing
             enviroBinary = Nothing
             outStream = Nothing
             GC.Collect()
